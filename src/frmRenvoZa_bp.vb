@@ -8,13 +8,16 @@ Public Class frmRenvoZa_bp
 
     Private Sub btncalcrent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncalcrent.Click
 
+        If Not IsNumeric(txtbaserent.Text) Then
+            MsgBox("Please enter the base rent as a number.")
+            Exit Sub
+        End If
+
         ' Each step rereads this label, so adjustments stack: 500 in Shoreline with fireplace and
         ' non-smoking gives 500+140+27-11 = 656.
         lblfinalamt.Text = txtbaserent.Text
 
         If cbobuilding.Text = "Shoreline" Then
-            ' The text is converted to a number before adding, so non-numeric base rent throws
-            ' here.
             lblfinalamt.Text = lblfinalamt.Text + 140
         End If
 

@@ -53,8 +53,25 @@ Public Class RentalCalculatorTests
     End Sub
 
     <Fact>
-    Public Sub CalculateRentWithNonNumericBaseRentInShorelineThrows()
-        Assert.Throws(Of InvalidCastException)(Function() ClickCalculateRent("abc", "Shoreline", False, False))
+    Public Sub CalculateRentWithEmptyBaseRentShowsAMessageInsteadOfCrashing()
+        Dim dialogShown As Boolean = False
+        Dim onIdle As EventHandler =
+            Sub(sender, e)
+                For Each open As Form In Application.OpenForms
+                    If TypeOf open IsNot ZalsaRia.frmRenvoZa_bp Then
+                        dialogShown = True
+                        open.Close()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        AddHandler Application.Idle, onIdle
+        Try
+            ClickCalculateRent("", "Shoreline", True, False)
+        Finally
+            RemoveHandler Application.Idle, onIdle
+        End Try
+        Assert.True(dialogShown)
     End Sub
 
 End Class
